@@ -303,7 +303,7 @@ NextStep:
 
     Private Sub tb_About_Click(ByVal sender As Object, _
              ByVal e As System.EventArgs)
-        dialogAbout.ShowDialog()
+        aboutconverter.ShowDialog()
     End Sub
 
     Private Sub tb_Exit_Click(ByVal sender As Object, _
@@ -1025,7 +1025,7 @@ NextStep:
     End Sub
 
     Private Sub HelpToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        helpconverter.Show()
+        help.Show()
     End Sub
 
     Private Sub Button1_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -1,0 +1,3 @@
+Public Class dialog_Results
+
+End Class
