@@ -94,10 +94,10 @@ Public Class main
             res = dialog_Folder.ShowDialog()
             If res = Windows.Forms.DialogResult.OK Then
                 myStr = dialog_Folder.SelectedPath
-                ' The trailing backslash lets CreateFileName append a file name directly; it also
+                ' The trailing separator lets CreateFileName append a file name directly; it also
                 ' adds one itself when the text lacks it.
-                If Not myStr.EndsWith("\") Then
-                    myStr += "\"
+                If Not myStr.EndsWith(IO.Path.DirectorySeparatorChar) Then
+                    myStr += IO.Path.DirectorySeparatorChar
                 End If
                 txt_DestDir.Text = myStr
             End If
@@ -497,8 +497,8 @@ NextStep:
     Private Function CreateFileName()
         Dim s As String = String.Empty
         s = txt_DestDir.Text
-        If Not s.EndsWith("\") Then
-            s += "\"
+        If Not s.EndsWith(IO.Path.DirectorySeparatorChar) Then
+            s += IO.Path.DirectorySeparatorChar
         End If
         If txt_FileName.TextLength > 0 Then
             nameCnt += 1
@@ -1024,7 +1024,7 @@ NextStep:
         aboutconverter.Show()
     End Sub
 
-    Private Sub HelpToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HelpToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) 
         help.Show()
     End Sub
 
