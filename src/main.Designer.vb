@@ -32,6 +32,7 @@ Partial Class main
         Me.Button1 = New System.Windows.Forms.Button()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
         Me.chk_Gray = New System.Windows.Forms.CheckBox()
+        Me.btn_Text = New System.Windows.Forms.Button()
         Me.gb_ImgFX = New System.Windows.Forms.GroupBox()
         Me.Label11 = New System.Windows.Forms.Label()
         Me.cmb_ROT = New System.Windows.Forms.ComboBox()
@@ -192,6 +193,7 @@ Partial Class main
         'GroupBox3
         '
         Me.GroupBox3.Controls.Add(Me.chk_Gray)
+        Me.GroupBox3.Controls.Add(Me.btn_Text)
         Me.GroupBox3.Location = New System.Drawing.Point(370, 457)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(353, 52)
@@ -208,6 +210,15 @@ Partial Class main
         Me.chk_Gray.TabIndex = 2
         Me.chk_Gray.Text = "Grayscale"
         Me.chk_Gray.UseVisualStyleBackColor = True
+        '
+        'btn_Text
+        '
+        Me.btn_Text.Location = New System.Drawing.Point(230, 18)
+        Me.btn_Text.Name = "btn_Text"
+        Me.btn_Text.Size = New System.Drawing.Size(75, 23)
+        Me.btn_Text.TabIndex = 3
+        Me.btn_Text.Text = "Add Text"
+        Me.btn_Text.UseVisualStyleBackColor = True
         '
         'gb_ImgFX
         '
@@ -1011,6 +1022,7 @@ Partial Class main
     Friend WithEvents gb_ImgFX As System.Windows.Forms.GroupBox
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents chk_Gray As System.Windows.Forms.CheckBox
+    Friend WithEvents btn_Text As System.Windows.Forms.Button
     Friend WithEvents cmb_ROT As System.Windows.Forms.ComboBox
     Friend WithEvents chk_FlipV As System.Windows.Forms.CheckBox
     Friend WithEvents chk_FlipH As System.Windows.Forms.CheckBox

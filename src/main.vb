@@ -320,7 +320,7 @@ NextStep:
     End Sub
 
     Private Sub btn_Text_Click(ByVal sender As Object, _
-             ByVal e As System.EventArgs)
+             ByVal e As System.EventArgs) Handles btn_Text.Click
         If lvFiles.SelectedItems.Count = 0 Then
             MsgBox("There are no images in the list.", _
                    MsgBoxStyle.Information, title)
