@@ -1024,7 +1024,7 @@ NextStep:
         aboutconverter.Show()
     End Sub
 
-    Private Sub HelpToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) 
+    Private Sub HelpToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem1.Click
         help.Show()
     End Sub
 
