@@ -8,7 +8,6 @@ Public Class MainWindowTests
                    Dim dir = NewDir()
                    Settings.txt_DestDir = dir
                    Settings.selFmt = 3
-                   Settings.Save()
                    Dim shownDir As String = Nothing, shownFormat As String = Nothing, quality As Boolean = True
                    Dim closeWhenShown As New Timer With {.Interval = 50}
                    AddHandler closeWhenShown.Tick, Sub()
