@@ -41,23 +41,37 @@ Public Class dialog_Text
         Me.Size = New Size(sb.Width - 10, sb.Height - 10)
         Me.Location = New Point(5, 5)
         Me.Cursor = Cursors.WaitCursor
+        ' The previews of an earlier opening are released before they are made anew.
+        For Each old As Image In imgList
+            old.Dispose()
+        Next
         imgList.Clear()
         For Each lvi As ListViewItem In main.lvFiles.Items
             Try
-                Dim m As Bitmap = PrepPreviewImage(Image.FromFile(lvi.Text))
-                imgList.Add(m)
+                ' The loaded file is released once its preview copy is made.
+                Using src As Image = Image.FromFile(lvi.Text)
+                    Dim m As Bitmap = PrepPreviewImage(src)
+                    ' The file name travels with its preview for the status bar.
+                    m.Tag = lvi.Text
+                    imgList.Add(m)
+                End Using
             Catch ex As Exception
                 MsgBox(ex.ToString, MsgBoxStyle.Exclamation, main.title)
             End Try
         Next
-        ' Needs at least one file to have loaded, since imgList(0) throws on an empty list.
+        ' With no preview made, such as when the resize size is empty, there is nothing to show
+        ' and the dialog closes.
+        If imgList.Count = 0 Then
+            Me.Close()
+            Exit Sub
+        End If
         ' SourceImage must be set before BrushColor and TextBrush below, because their setters
         ' redraw the preview.
         SourceImage = imgList(0)
         index = 0
-        ' Navigation takes the list view count, so imgList and the list view stay index-aligned
-        ' only while every listed file loads.
-        imgCnt = main.lvFiles.Items.Count
+        ' Navigation counts the previews, since a file that fails to load has none and leaves
+        ' imgList shorter than the list view.
+        imgCnt = imgList.Count
         txt_Text.Font = My.Settings.TxtFont
         ' Setting Value in code does not raise Scroll, so the label is updated by hand.
         sldr_Opc.Value = My.Settings.Opacity
@@ -213,7 +227,11 @@ Public Class dialog_Text
                 g.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
                 g.DrawString(TextForImages, txt_Text.Font, TextBrush, p, StringFormat.GenericTypographic)
             End If
+            g.Dispose()
+            ' The preview shown before is released once the box shows the new one.
+            Dim shown As Image = picbox.Image
             picbox.Image = Me.img
+            If shown IsNot Nothing Then shown.Dispose()
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -227,7 +245,7 @@ Public Class dialog_Text
             tb_Back.Enabled = True
             tb_GotoFirst.Enabled = True
         End If
-        If index = main.lvFiles.Items.Count - 1 Then
+        If index = imgCnt - 1 Then
             tb_Next.Enabled = False
             tb_GotoLast.Enabled = False
         Else
@@ -237,7 +255,7 @@ Public Class dialog_Text
         Dim temp As Integer = 1
         ' Index is zero-based and shown one-based, so index 2 of 5 images reads "3 of 5".
         tb_LblSelImage.Text = CDbl(index) + temp.ToString & " of " & imgCnt.ToString
-        lbl_Stat.Text = main.lvFiles.Items(index).Text
+        lbl_Stat.Text = imgList(index).Tag
     End Sub
 
     Private Sub sldr_Opc_Scroll(sender As Object, e As EventArgs) Handles sldr_Opc.Scroll
@@ -373,6 +391,8 @@ Public Class dialog_Text
             Return tBrush
         End Get
         Set(value As SolidBrush)
+            ' The brush it replaces is released.
+            If tBrush IsNot Nothing Then tBrush.Dispose()
             tBrush = value
             ' Redraws at once, so SourceImage must already be set.
             UpdateImage()

@@ -179,6 +179,11 @@ Public Class main
     ''' </summary>
     Private Sub tb_Convert_Click(ByVal sender As Object, _
              ByVal e As System.EventArgs)
+        ' An empty box would put every file at the root of the drive, so nothing is converted.
+        If txt_DestDir.TextLength = 0 Then
+            MsgBox("Choose an output image directory first.", MsgBoxStyle.Exclamation, title)
+            Exit Sub
+        End If
         dialog_Results.lb_Results.Items.Clear()
         nameCnt = 0
         For l = 0 To lvFiles.Items.Count - 1
@@ -195,7 +200,8 @@ Public Class main
                     GoTo NextStep
                 End If
                 ' Image.FromFile keeps the source file locked until the image is disposed. That
-                ' happens as soon as the image has been drawn into the new bitmap.
+                ' happens as soon as the image has been drawn into the new bitmap, or in the
+                ' handler below when a step fails.
                 tmpBMP = Image.FromFile(lvFiles.Items.Item(l).Text)
                 Dim s As String = cmb_Format.SelectedItem.ToString
                 If chk_Reformat.Checked Then
@@ -210,6 +216,7 @@ Public Class main
                 Dim g As Graphics = Graphics.FromImage(bmp)
                 g.DrawImage(tmpBMP, New Rectangle(0, 0, imgSize.Width, imgSize.Height))
                 tmpBMP.Dispose()
+                g.Dispose()
 
                 ' Flips run before rotation. With a 90 or 270 degree turn, swapping these steps
                 ' would mirror the picture along the other axis.
@@ -250,11 +257,13 @@ Public Class main
                     Case 2 : y = bmp.Height / 2 - My.Settings.txt_Rsize.Height / 2
                     Case 3 : y = bmp.Height - My.Settings.txt_Rsize.Height - 2
                 End Select
-                ' GrayScale may have replaced bmp, leaving the earlier Graphics tied to the old
-                ' bitmap. The caption needs a Graphics for the current one.
+                ' The earlier Graphics was released and GrayScale may have replaced bmp, so the
+                ' caption needs a Graphics for the current one.
                 g = Graphics.FromImage(bmp)
                 g.DrawString(My.Settings.TxtString, My.Settings.TxtFont, brush, _
                             x, y, StringFormat.GenericTypographic)
+                g.Dispose()
+                brush.Dispose()
                 ' Only JPEG gets an explicit quality setting. The slider range is 10 to 100, and
                 ' its value is passed as is.
                 If imgFormat.Equals(ImageFormat.Jpeg) Then
@@ -268,9 +277,11 @@ Public Class main
                 Else
                     bmp.Save(fileNameStr, imgFormat)
                 End If
+                bmp.Dispose()
                 dialog_Results.lb_Results.Items.Add(fileNameStr & " : SUCCESS!")
                 dialog_Results.lb_Results.Items.Add("")
             Catch ex As Exception
+                If tmpBMP IsNot Nothing Then tmpBMP.Dispose()
                 MsgBox(ex.ToString)
                 If Not System.IO.File.Exists(fileNameStr) Then
                     dialog_Results.lb_Results.Items.Add(fileNameStr & " : FILE NOT FOUND")
@@ -327,6 +338,8 @@ NextStep:
         Else
             Try
                 dialog_Text.SourceImage = Image.FromFile(lvFiles.Items(0).Text)
+                ' The dialog makes its previews anew when it loads, so this file is released here.
+                dialog_Text.SourceImage.Dispose()
             Catch ex As Exception
                 MsgBox(ex.ToString, MsgBoxStyle.Exclamation, title)
                 Exit Sub
@@ -400,6 +413,8 @@ NextStep:
             Dim g As Graphics = Graphics.FromImage(bmp)
             g.DrawImage(tmpBMP, 0, 0)
             tmpBMP.Dispose()
+            g.Dispose()
+            bmp.Dispose()
 
             Dim file As New System.IO.FileInfo(selFile)
         Catch ex As Exception
@@ -483,6 +498,7 @@ NextStep:
             Case ".png" : Return ImageFormat.Png
             Case ".tif" : Return ImageFormat.Tiff
             Case Else
+                msg = ext & " is not a supported image format."
                 MsgBox(msg, MsgBoxStyle.Information, "Error")
                 Return Nothing
         End Select
@@ -534,7 +550,8 @@ NextStep:
     ''' <summary>
     ''' Each output channel becomes 0.3R + 0.59G + 0.11B, and alpha is copied unchanged. The weights
     ''' sum to 1, so white stays 255, and pure red (255,0,0) becomes about 76 in all three channels.
-    ''' On failure a message is shown and Nothing is returned.
+    ''' The source image is disposed, since every caller replaces it with the result. On failure a
+    ''' message is shown and Nothing is returned.
     ''' </summary>
     Friend Function GrayScale(ByVal img As Drawing.Image)
         Try
@@ -558,6 +575,7 @@ NextStep:
             g.DrawImage(img, New Rectangle(0, 0, img.Width, img.Height), _
                         0, 0, img.Width, img.Height, GraphicsUnit.Pixel, attributes)
             g.Dispose()
+            img.Dispose()
 
             Return bmp
         Catch ex As Exception
@@ -631,6 +649,11 @@ NextStep:
     ''' to be made in every copy.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' An empty box would put every file at the root of the drive, so nothing is converted.
+        If txt_DestDir.TextLength = 0 Then
+            MsgBox("Choose an output image directory first.", MsgBoxStyle.Exclamation, title)
+            Exit Sub
+        End If
         dialog_Results.lb_Results.Items.Clear()
         nameCnt = 0
         For l = 0 To lvFiles.Items.Count - 1
@@ -653,6 +676,7 @@ NextStep:
                 Dim g As Graphics = Graphics.FromImage(bmp)
                 g.DrawImage(tmpBMP, New Rectangle(0, 0, imgSize.Width, imgSize.Height))
                 tmpBMP.Dispose()
+                g.Dispose()
 
                 If chk_FlipH.Checked Then
                     bmp.RotateFlip(RotateFlipType.RotateNoneFlipX)
@@ -687,6 +711,8 @@ NextStep:
                 g = Graphics.FromImage(bmp)
                 g.DrawString(My.Settings.TxtString, My.Settings.TxtFont, brush, _
                             x, y, StringFormat.GenericTypographic)
+                g.Dispose()
+                brush.Dispose()
                 If imgFormat.Equals(ImageFormat.Jpeg) Then
                     Dim myEncoder As Imaging.Encoder = Nothing
                     Dim myImageCodecInfo As ImageCodecInfo = GetEncoder(ImageFormat.Jpeg)
@@ -698,9 +724,11 @@ NextStep:
                 Else
                     bmp.Save(fileNameStr, imgFormat)
                 End If
+                bmp.Dispose()
                 dialog_Results.lb_Results.Items.Add(fileNameStr & " : SUCCESS!")
                 dialog_Results.lb_Results.Items.Add("")
             Catch ex As Exception
+                If tmpBMP IsNot Nothing Then tmpBMP.Dispose()
                 MsgBox(ex.ToString)
                 If Not System.IO.File.Exists(fileNameStr) Then
                     dialog_Results.lb_Results.Items.Add(fileNameStr & " : FILE NOT FOUND")
@@ -774,6 +802,11 @@ NextStep:
     ''' reported as " - Error", the same label as a failure that leaves output behind.
     ''' </summary>
     Private Sub ConvertToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConvertToolStripMenuItem.Click
+        ' An empty box would put every file at the root of the drive, so nothing is converted.
+        If txt_DestDir.TextLength = 0 Then
+            MsgBox("Choose an output image directory first.", MsgBoxStyle.Exclamation, title)
+            Exit Sub
+        End If
         dialog_Results.lb_Results.Items.Clear()
         nameCnt = 0
         For l = 0 To lvFiles.Items.Count - 1
@@ -796,6 +829,7 @@ NextStep:
                 Dim g As Graphics = Graphics.FromImage(bmp)
                 g.DrawImage(tmpBMP, New Rectangle(0, 0, imgSize.Width, imgSize.Height))
                 tmpBMP.Dispose()
+                g.Dispose()
 
                 If chk_FlipH.Checked Then
                     bmp.RotateFlip(RotateFlipType.RotateNoneFlipX)
@@ -830,6 +864,8 @@ NextStep:
                 g = Graphics.FromImage(bmp)
                 g.DrawString(My.Settings.TxtString, My.Settings.TxtFont, brush, _
                             x, y, StringFormat.GenericTypographic)
+                g.Dispose()
+                brush.Dispose()
                 If imgFormat.Equals(ImageFormat.Jpeg) Then
                     Dim myEncoder As Imaging.Encoder = Nothing
                     Dim myImageCodecInfo As ImageCodecInfo = GetEncoder(ImageFormat.Jpeg)
@@ -841,9 +877,11 @@ NextStep:
                 Else
                     bmp.Save(fileNameStr, imgFormat)
                 End If
+                bmp.Dispose()
                 dialog_Results.lb_Results.Items.Add(fileNameStr & " - Images Converted ")
                 dialog_Results.lb_Results.Items.Add("")
             Catch ex As Exception
+                If tmpBMP IsNot Nothing Then tmpBMP.Dispose()
                 MsgBox(ex.ToString)
                 If Not System.IO.File.Exists(fileNameStr) Then
                     dialog_Results.lb_Results.Items.Add(fileNameStr & " - Images not Founded")
@@ -921,6 +959,11 @@ NextStep:
     ''' Same pipeline and result wording as ConvertToolStripMenuItem_Click.
     ''' </summary>
     Private Sub ToolStripButton2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
+        ' An empty box would put every file at the root of the drive, so nothing is converted.
+        If txt_DestDir.TextLength = 0 Then
+            MsgBox("Choose an output image directory first.", MsgBoxStyle.Exclamation, title)
+            Exit Sub
+        End If
         dialog_Results.lb_Results.Items.Clear()
         nameCnt = 0
         For l = 0 To lvFiles.Items.Count - 1
@@ -943,6 +986,7 @@ NextStep:
                 Dim g As Graphics = Graphics.FromImage(bmp)
                 g.DrawImage(tmpBMP, New Rectangle(0, 0, imgSize.Width, imgSize.Height))
                 tmpBMP.Dispose()
+                g.Dispose()
 
                 If chk_FlipH.Checked Then
                     bmp.RotateFlip(RotateFlipType.RotateNoneFlipX)
@@ -977,6 +1021,8 @@ NextStep:
                 g = Graphics.FromImage(bmp)
                 g.DrawString(My.Settings.TxtString, My.Settings.TxtFont, brush, _
                             x, y, StringFormat.GenericTypographic)
+                g.Dispose()
+                brush.Dispose()
                 If imgFormat.Equals(ImageFormat.Jpeg) Then
                     Dim myEncoder As Imaging.Encoder = Nothing
                     Dim myImageCodecInfo As ImageCodecInfo = GetEncoder(ImageFormat.Jpeg)
@@ -988,9 +1034,11 @@ NextStep:
                 Else
                     bmp.Save(fileNameStr, imgFormat)
                 End If
+                bmp.Dispose()
                 dialog_Results.lb_Results.Items.Add(fileNameStr & " - Images Converted ")
                 dialog_Results.lb_Results.Items.Add("")
             Catch ex As Exception
+                If tmpBMP IsNot Nothing Then tmpBMP.Dispose()
                 MsgBox(ex.ToString)
                 If Not System.IO.File.Exists(fileNameStr) Then
                     dialog_Results.lb_Results.Items.Add(fileNameStr & " - Images not Founded")

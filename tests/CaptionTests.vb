@@ -71,6 +71,38 @@ Public Class CaptionTests
     End Sub
 
     <Fact>
+    Sub AddText_AFileThatFailsToLoadIsLeftOut_AndWithNoneLoadedTheDialogClosesItself()
+        Ui.Run(Sub()
+                   Dim src = NewDir()
+                   Dim a = MakeImage(IO.Path.Combine(src, "a.png"), 20, 10, Imaging.ImageFormat.Png)
+                   Dim broken = IO.Path.Combine(src, "b.png")
+                   IO.File.WriteAllText(broken, "not a picture")
+                   Dim c = MakeImage(IO.Path.Combine(src, "c.png"), 20, 10, Imaging.ImageFormat.Png)
+                   Dim m = MainWith(NewDir())
+                   AddImages(m, a, broken, c)
+                   Dim seen As New List(Of String)
+                   Dim others = WithTextDialog(m, Sub(d)
+                                                      For Each i In {1, 2}
+                                                          d.tb_Next.PerformClick()
+                                                          seen.Add(d.tb_LblSelImage.Text & " " & d.lbl_Stat.Text & " " & d.tb_Next.Enabled)
+                                                      Next
+                                                      d.tb_Cancel.PerformClick()
+                                                  End Sub)
+                   Assert.Equal({"2 of 2 " & c & " False", "2 of 2 " & c & " False"}, seen)
+                   Assert.Equal({m.title}, others)
+                   ' An empty width gives no preview at all.
+                   m.txt_AbsWidth.Text = ""
+                   Dim opened = False
+                   others = WithTextDialog(m, Sub(d)
+                                                  opened = True
+                                                  d.tb_Cancel.PerformClick()
+                                              End Sub)
+                   Assert.False(opened)
+                   Assert.Equal({m.title, m.title, m.title}, others)
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub AddText_CancelKeepsTheSettings_AndTheDialogReopensWithTheSavedAlignmentChecked()
         Ui.Run(Sub()
                    Dim a As String = Nothing, b As String = Nothing

@@ -47,6 +47,23 @@ Public Class ConvertTests
     End Sub
 
     <Fact>
+    Sub Convert_WithNoOutputFolderChosen_WritesNothing_AndSaysSo()
+        Ui.Run(Sub()
+                   Dim src = NewDir()
+                   Dim m = MainWith("", Png(src, "a.png", 8, 8))
+                   m.txt_FileName.Text = IO.Path.GetFileName(src)
+                   Dim boxes As New List(Of String)
+                   Dim lines = Convert(m.ConvertToolStripMenuItem, boxes)
+                   Dim atRoot = IO.Path.Combine(IO.Path.GetPathRoot(src), m.txt_FileName.Text & "_1.jpg")
+                   Dim written = IO.File.Exists(atRoot)
+                   If written Then IO.File.Delete(atRoot)
+                   Assert.False(written)
+                   Assert.Empty(lines)
+                   Assert.Equal({m.title}, boxes)
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub Names_BaseNameCountsUp_AnExistingFileIsKeptAndReported_NoBaseNameKeepsTheSourceName()
         Ui.Run(Sub()
                    Dim src = NewDir(), dest = NewDir()
