@@ -252,9 +252,8 @@ Public Class dialog_Text
             tb_Next.Enabled = True
             tb_GotoLast.Enabled = True
         End If
-        Dim temp As Integer = 1
         ' Index is zero-based and shown one-based, so index 2 of 5 images reads "3 of 5".
-        tb_LblSelImage.Text = CDbl(index) + temp.ToString & " of " & imgCnt.ToString
+        tb_LblSelImage.Text = (index + 1).ToString & " of " & imgCnt.ToString
         lbl_Stat.Text = imgList(index).Tag
     End Sub
 
